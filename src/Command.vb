@@ -34,6 +34,8 @@ Public Class Command
         proc_.StartInfo.RedirectStandardError = True
         proc_.StartInfo.RedirectStandardInput = True
         proc_.StartInfo.RedirectStandardOutput = True
+        ' Exited, and so OnClosed, is raised only with this set.
+        proc_.EnableRaisingEvents = True
     End Sub
 
     Public Sub Start()
@@ -44,10 +46,10 @@ Public Class Command
     End Sub
 
     Public Sub Close()
-        ' Kill throws if the process was never started or has already exited; isRunning_ then
-        ' stays True.
-        proc_.Kill()
+        ' isRunning_ is cleared first, so an Exited event that the kill brings finds the server
+        ' stopped. Kill throws on a process that has already exited, so only a running one is killed.
         isRunning_ = False
+        If Not proc_.HasExited Then proc_.Kill()
     End Sub
 
     Private Sub MonitorMessage()

@@ -45,8 +45,12 @@ Public Class Server
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Runs on a thread-pool thread, so OnClosed is raised on the ListView's thread. A server that
+    ''' Close has stopped raises nothing.
+    ''' </summary>
     Private Sub cmd_OnClosed() Handles cmd_.OnClosed
-        RaiseEvent OnClosed()
+        If Me.IsRunning Then lv_.Invoke(Sub() RaiseEvent OnClosed())
     End Sub
 
     Public ReadOnly Property IsRunning() As Boolean
