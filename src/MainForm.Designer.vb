@@ -8,6 +8,9 @@ Partial Class MainForm
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                ' Mono's NotifyIcon does not join components, and left to its finalizer it hangs
+                ' the exit.
+                Tray.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

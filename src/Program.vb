@@ -5,10 +5,6 @@ Module Program
     <STAThread()>
     Sub Main()
         Application.EnableVisualStyles()
-        Dim form As New MainForm
-        Application.Run(form)
-        ' Mono's NotifyIcon does not join the form's components, so the form leaves it undisposed,
-        ' and its finalizer then hangs the exit.
-        form.Tray.Dispose()
+        Application.Run(New MainForm)
     End Sub
 End Module

@@ -30,8 +30,6 @@ Friend Module Ui
                                                Reply("Yes", Sub() form.btStopAll.PerformClick())
                                                form.Dispose()
                                            End If
-                                           ' As Program.Main does after the form's run.
-                                           form.Tray.Dispose()
                                        End Try
                                    End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
