@@ -31,7 +31,9 @@ Public Class Command
         proc_.StartInfo.FileName = fInfo_.FullName
         ' Redirecting the standard streams requires UseShellExecute to be False.
         proc_.StartInfo.UseShellExecute = False
-        proc_.StartInfo.RedirectStandardError = True
+        ' Standard error is not read here, so it stays the launcher's own: a redirected one would fill
+        ' its pipe and block the server.
+        proc_.StartInfo.RedirectStandardError = False
         proc_.StartInfo.RedirectStandardInput = True
         proc_.StartInfo.RedirectStandardOutput = True
         ' Exited, and so OnClosed, is raised only with this set.
@@ -73,6 +75,9 @@ Public Class Command
 
     Private Sub proc_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles proc_.Exited
         RaiseEvent OnClosed()
+        ' The server has ended, whatever the answer to the stop prompt: the reader thread ends and
+        ' IsRunning reports it.
+        isRunning_ = False
     End Sub
 
 End Class

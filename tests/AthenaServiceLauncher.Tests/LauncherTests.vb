@@ -72,6 +72,12 @@ Public Class LauncherTests
                      Assert.Equal({"2", "3", "4"}, rows.Select(Function(r) r.Text))
                      Assert.Equal({"Line 1", "Line 2", "Line 3"}, rows.Select(Function(r) r.SubItems(2).Text))
                      Assert.Matches("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d$", rows(0).SubItems(1).Text)
+
+                     ' A server that writes much to its error stream goes on to its output lines.
+                     form.tabControl.SelectedTab = form.tPageChar
+                     form.txtCharServerPath.Text = IO.Path.Combine(Folder, "ErrorServer.exe")
+                     form.btCharServerStart.PerformClick()
+                     Assert.True(WaitFor(Function() form.lvChar.Items.Count = 1 AndAlso form.lvChar.Items(0).SubItems(2).Text = "Errors written."))
                  End Sub)
     End Sub
 
@@ -109,7 +115,7 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Public Sub ServerThatEndsByItself_AsksAndYesResetsTheTab()
+    Public Sub ServerThatEndsByItself_AsksAndYesResetsTheTab_AfterNoItIsNoLongerRunning()
         ' The browser stand-in prints one line and ends.
         WithForm(Sub(form)
                      Dim shown As List(Of String) = Reply("Yes", Sub()
@@ -120,6 +126,16 @@ Public Class LauncherTests
                      Assert.StartsWith("Login server will be stopped.", shown(0))
                      Assert.True(form.btLoginServerStart.Enabled)
                      Assert.False(form.btLoginServerStop.Enabled)
+
+                     ' Quitting asks nothing, as no server runs.
+                     shown = Reply("No", Sub()
+                                             StartLogin(form, IO.Path.Combine(Folder, "iexplore.exe"))
+                                             Pump(3)
+                                             form.退出ToolStripMenuItem.PerformClick()
+                                             Pump(1.5)
+                                         End Sub)
+                     Assert.Single(shown)
+                     Assert.True(form.IsDisposed)
                  End Sub)
     End Sub
 
