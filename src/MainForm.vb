@@ -243,7 +243,7 @@ Public Class MainForm
         txtCharServerPath.Text = AppSettings.SETTINGS_PATH_CHAR
         txtMapServerPath.Text = AppSettings.SETTINGS_PATH_MAP
 
-        txtDatabaseHost.Text = AppSettings.SETTINGS_DATABASE_HOST
+        txtDatabaseHost.Text = AppSettings.SETTINGS_DATABASE_HOST & ":" & AppSettings.SETTINGS_DATABASE_PORT
         txtDatabaseName.Text = AppSettings.SETTINGS_DATABASE_NAME
         txtDatabaseUser.Text = AppSettings.SETTINGS_DATABASE_USER
         txtDatabasePassword.Text = AppSettings.SETTINGS_DATABASE_PASSWORD
@@ -376,9 +376,9 @@ Public Class MainForm
     End Sub
 
     Private Sub btDatabaseCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDatabaseCancel.Click
-        ' Restores the boxes from the saved settings. The host box gets the host alone, without
-        ' its port, as on load.
-        txtDatabaseHost.Text = AppSettings.SETTINGS_DATABASE_HOST
+        ' Restores the boxes from the saved settings. The host box gets the host and its port, as on
+        ' load, so that OK keeps the port.
+        txtDatabaseHost.Text = AppSettings.SETTINGS_DATABASE_HOST & ":" & AppSettings.SETTINGS_DATABASE_PORT
         txtDatabaseName.Text = AppSettings.SETTINGS_DATABASE_NAME
         txtDatabaseUser.Text = AppSettings.SETTINGS_DATABASE_USER
         txtDatabasePassword.Text = AppSettings.SETTINGS_DATABASE_PASSWORD

@@ -28,7 +28,7 @@ Public Class LauncherTests
                      Assert.Equal("/srv/login.exe", form.txtLoginServerPath.Text)
                      Assert.Equal("/srv/char.exe", form.txtCharServerPath.Text)
                      Assert.Equal("/srv/map.exe", form.txtMapServerPath.Text)
-                     Assert.Equal("localhost", form.txtDatabaseHost.Text)
+                     Assert.Equal("localhost:3306", form.txtDatabaseHost.Text)
                      Assert.Equal("ragnarok", form.txtDatabaseUser.Text)
                      Assert.Equal(english.DbSuccess, form.tslabStatus.Text)
                  End Sub)
@@ -40,7 +40,7 @@ Public Class LauncherTests
                      Dim chinese As New Chinese_zh_cn
                      Assert.Equal(chinese.StartAll, form.btStartAll.Text)
                      Assert.Equal("", form.txtLoginServerPath.Text)
-                     Assert.Equal("127.0.0.1", form.txtDatabaseHost.Text)
+                     Assert.Equal("127.0.0.1:3306", form.txtDatabaseHost.Text)
                      Assert.Equal("ragnarok", form.txtDatabaseName.Text)
                      Assert.Equal(chinese.DbSuccess, form.tslabStatus.Text)
                  End Sub)
@@ -222,10 +222,14 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Public Sub DatabaseOk_WithAHostAloneOrAWrongPassword_TakesPort3306OrFails()
+    Public Sub DatabaseOk_KeepsTheLoadedPort_TakesPort3306ForAHostAlone_FailsOnAWrongPassword()
         WriteSettings("SETTINGS_DATABASE_PORT=1")
         WithForm(Sub(form)
                      form.tabControl.SelectedTab = form.tPageSettings
+                     form.txtDatabasePassword.Text = "ragnarok"
+                     form.btDatabaseOk.PerformClick()
+                     Assert.Equal("1", AppSettings.SETTINGS_DATABASE_PORT)
+
                      form.txtDatabaseHost.Text = "localhost"
                      form.btDatabaseOk.PerformClick()
                      Assert.Equal("3306", AppSettings.SETTINGS_DATABASE_PORT)
@@ -246,7 +250,7 @@ Public Class LauncherTests
                      form.txtDatabaseUser.Text = "someone"
                      form.txtDatabasePassword.Text = "secret"
                      form.btDatabaseCancel.PerformClick()
-                     Assert.Equal({"127.0.0.1", "ragnarok", "ragnarok", "ragnarok"},
+                     Assert.Equal({"127.0.0.1:3306", "ragnarok", "ragnarok", "ragnarok"},
                                   {form.txtDatabaseHost.Text, form.txtDatabaseName.Text, form.txtDatabaseUser.Text, form.txtDatabasePassword.Text})
                  End Sub)
     End Sub
@@ -306,7 +310,7 @@ Public Class LauncherTests
         WithForm(Sub(form)
                      Assert.Equal(New English_en_us().StartAll, form.btStartAll.Text)
                      Assert.Equal(GameServer, form.txtMapServerPath.Text)
-                     Assert.Equal("localhost", form.txtDatabaseHost.Text)
+                     Assert.Equal("localhost:3306", form.txtDatabaseHost.Text)
                      Assert.Equal(New English_en_us().DbSuccess, form.tslabStatus.Text)
                  End Sub)
     End Sub
