@@ -275,17 +275,18 @@ Public Class MainForm
 
     '-------------------------------------------------------------Methods------------------------------------------------------
     Private Sub SelectFile(ByVal control As TextBox)
-        Dim ofd As New OpenFileDialog
+        Using ofd As New OpenFileDialog
 
-        ofd.Multiselect = False
-        ofd.Filter = "可执行文件 (*.EXE)|*.EXE"
-        If ofd.ShowDialog() <> Windows.Forms.DialogResult.OK Then
-            Exit Sub
-        End If
+            ofd.Multiselect = False
+            ofd.Filter = "可执行文件 (*.EXE)|*.EXE"
+            If ofd.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                Exit Sub
+            End If
 
-        ' The text box changes only when the dialog returns OK. Cancelling keeps the previous
-        ' path.
-        control.Text = ofd.FileName
+            ' The text box changes only when the dialog returns OK. Cancelling keeps the previous
+            ' path.
+            control.Text = ofd.FileName
+        End Using
     End Sub
 
     Private Sub countTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles countTimer.Tick
