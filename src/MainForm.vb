@@ -136,7 +136,7 @@ Public Class MainForm
     '----------------------------------------------------------------------------------------------------------------------------
 
     '------------------------------------------------------Char Server Tab Page--------------------------------------------------
-    Private Sub btCharServerPathBrower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCharServerPathBrowser.Click
+    Private Sub btCharServerPathBrowser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCharServerPathBrowser.Click
         SelectFile(txtCharServerPath)
         AppSettings.SETTINGS_PATH_CHAR = txtCharServerPath.Text.Trim()
     End Sub
