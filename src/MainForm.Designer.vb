@@ -94,7 +94,7 @@ Partial Class MainForm
         Me.labOnlineBuyCount = New System.Windows.Forms.Label()
         Me.Tray = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.menuTray = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.GToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.打开主界面ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.语言ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.简体中文ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.繁体中文ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -762,15 +762,15 @@ Partial Class MainForm
         '
         'menuTray
         '
-        Me.menuTray.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GToolStripMenuItem, Me.语言ToolStripMenuItem, Me.ToolStripSeparator1, Me.退出ToolStripMenuItem})
+        Me.menuTray.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.打开主界面ToolStripMenuItem, Me.语言ToolStripMenuItem, Me.ToolStripSeparator1, Me.退出ToolStripMenuItem})
         Me.menuTray.Name = "menuTray"
         Me.menuTray.Size = New System.Drawing.Size(135, 76)
         '
-        'GToolStripMenuItem
+        '打开主界面ToolStripMenuItem
         '
-        Me.GToolStripMenuItem.Name = "GToolStripMenuItem"
-        Me.GToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
-        Me.GToolStripMenuItem.Text = "打开主界面"
+        Me.打开主界面ToolStripMenuItem.Name = "打开主界面ToolStripMenuItem"
+        Me.打开主界面ToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.打开主界面ToolStripMenuItem.Text = "打开主界面"
         '
         '语言ToolStripMenuItem
         '
@@ -902,7 +902,7 @@ Partial Class MainForm
     Friend WithEvents labOnlineBuyCount As System.Windows.Forms.Label
     Friend WithEvents Tray As System.Windows.Forms.NotifyIcon
     Friend WithEvents menuTray As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 打开主界面ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 语言ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 简体中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents 繁体中文ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

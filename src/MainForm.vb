@@ -390,7 +390,7 @@ Public Class MainForm
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub GToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GToolStripMenuItem.Click
+    Private Sub 打开主界面ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打开主界面ToolStripMenuItem.Click
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
     End Sub
 

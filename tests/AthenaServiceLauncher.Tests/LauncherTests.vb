@@ -283,7 +283,7 @@ Public Class LauncherTests
                      Assert.True(WaitFor(Function() form.WindowState = FormWindowState.Minimized))
                      Assert.False(form.IsDisposed)
 
-                     form.GToolStripMenuItem.PerformClick()
+                     form.打开主界面ToolStripMenuItem.PerformClick()
                      Assert.True(WaitFor(Function() form.WindowState = FormWindowState.Normal))
                  End Sub)
     End Sub
